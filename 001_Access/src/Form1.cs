@@ -28,6 +28,9 @@ namespace 连接Access数据库
             base.Dispose(disposing);
         }
 
+        private System.ComponentModel.IContainer components;
+        private ADODC _Adodc1;
+
         internal virtual ADODC Adodc1
         {
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
