@@ -20,7 +20,7 @@ namespace 连接Access数据库
         {
             if (disposing)
             {
-                if ((components is not null))
+                if (components is not null)
                 {
                     components.Dispose();
                 }
